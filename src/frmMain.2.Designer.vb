@@ -1,0 +1,59 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grpCommand As System.Windows.Forms.GroupBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chkCommandGrav As System.Windows.Forms.CheckBox
+    Friend WithEvents cboCommandType As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents StatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents cboRange As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cboAttacks As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents cboAttackType As System.Windows.Forms.ComboBox
+    Friend WithEvents chkStabilised As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHalfRange As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSoftAttack As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHardAttack As System.Windows.Forms.CheckBox
+    Friend WithEvents grpMovement As System.Windows.Forms.GroupBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents cboMovementType As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents cboMoveValue As System.Windows.Forms.ComboBox
+    Friend WithEvents grpAssault As System.Windows.Forms.GroupBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents cboAssaultValue As System.Windows.Forms.ComboBox
+    Friend WithEvents grpHitsSave As System.Windows.Forms.GroupBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents cboHitsValue As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents cboSaveValue As System.Windows.Forms.ComboBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents cboTechLevel As System.Windows.Forms.ComboBox
+    Friend WithEvents chkPlasma As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHVPenetrator As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHighImpact As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCryonic As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAutoLinked As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAntiGrav As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAdaptiveCamo As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTargetDesignator As System.Windows.Forms.CheckBox
+    Friend WithEvents chkStealth As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPowerShield As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAA As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPulse As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTeleportation As System.Windows.Forms.CheckBox
+    Friend WithEvents grpUnitAttributes As System.Windows.Forms.GroupBox
+    Friend WithEvents chkSplitFire As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSlowFiring As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRestricted As System.Windows.Forms.CheckBox
+
+End Class

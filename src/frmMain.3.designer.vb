@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkRecce As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMassive As System.Windows.Forms.CheckBox
+    Friend WithEvents chkIndependent As System.Windows.Forms.CheckBox
+    Friend WithEvents chkExpendable As System.Windows.Forms.CheckBox
+    Friend WithEvents chkElite As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDeploy As System.Windows.Forms.CheckBox
+    Friend WithEvents chkConscripts As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAllRoundVision As System.Windows.Forms.CheckBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents cboCarryingCapacity As System.Windows.Forms.ComboBox
+    Friend WithEvents chkTunneller As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTough As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSupportTroops As System.Windows.Forms.CheckBox
+    Friend WithEvents chkStubborn As System.Windows.Forms.CheckBox
+    Friend WithEvents StatusLabelPoints As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents CommandUnitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RecceUnitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InfantryUnitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InfantryUpgradeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArmouredUnitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AirDefenceUnitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArtilleryUnitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AircraftUnitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cboShieldDome As System.Windows.Forms.ComboBox
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents grpAttacks As System.Windows.Forms.GroupBox
+    Friend WithEvents tabAttacks As System.Windows.Forms.TabControl
+    Friend WithEvents tabAttacks1 As System.Windows.Forms.TabPage
+    Friend WithEvents tabAttacks2 As System.Windows.Forms.TabPage
+    Friend WithEvents chkCryonic2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHighImpact2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkStabilised2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSplitFire2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cboAttackType2 As System.Windows.Forms.ComboBox
+    Friend WithEvents chkSlowFiring2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHalfRange2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHVPenetrator2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents chkPlasma2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSoftAttack2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPulse2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cboAttacks2 As System.Windows.Forms.ComboBox
+    Friend WithEvents chkHardAttack2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAntiGrav2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+End Class
