@@ -1,0 +1,7 @@
+Public Class frmAbout
+
+  Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    lblVersion.Text = "Version " & My.Application.Info.Version.ToString
+  End Sub
+
+End Class
