@@ -32,7 +32,7 @@ Partial Public Class frmMain
                                                                         cboAssaultValue.SelectionChangeCommitted, _
                                                                         cboSaveValue.SelectionChangeCommitted, _
                                                                         cboHitsValue.SelectionChangeCommitted, _
-                                                                        cboCarryingCapacity.SelectionChangeCommitted, cboAttackType.SelectionChangeCommitted, cboRange.SelectionChangeCommitted, cboAttackType2.SelectionChangeCommitted, cboRange2.SelectionChangeCommitted, cboAttacks2.SelectionChangeCommitted
+                                                                        cboCarryingCapacity.SelectionChangeCommitted, cboAttackType.SelectionChangeCommitted, cboRange.SelectionChangeCommitted, cboAttackType2.SelectionChangeCommitted, cboRange2.SelectionChangeCommitted, cboAttacks2.SelectionChangeCommitted, cboShieldDome.SelectionChangeCommitted, cboTechLevel.SelectionChangeCommitted
 
     CalculateUnitPoints()
   End Sub
@@ -663,9 +663,9 @@ Partial Public Class frmMain
 
     'Multiplier for tech level
     Select Case cboTechLevel.SelectedIndex
-      Case 1 ' 2 Advanced
+      Case 3 ' 2 Advanced
         SubTotal = SubTotal * 2
-      Case 3 '(1/2) Primitive
+      Case 1 '(1/2) Primitive
         SubTotal = SubTotal * 0.5
     End Select
 
