@@ -95,12 +95,12 @@ Partial Public Class frmMain
 
     ShowUnitType(UnitTypeID)
 
-    ShowPoints("0")
-
-    ' Clearing a checked box raises CheckedChanged and recalculates, so the points label may be
-    ' rewritten after the "0" above. Clearing combo indexes does not raise
+    ' Clearing a checked box raises CheckedChanged and recalculates before every field is
+    ' clear, so the points are reset after it. Clearing combo indexes does not raise
     ' SelectionChangeCommitted.
     ClearControls(Me)
+
+    ShowPoints("0")
 
     ' Every group is disabled first, and each unit type then enables only the groups it uses.
     EnableControls(False)
