@@ -230,7 +230,6 @@ Public Class CalculatorTests
   <InlineData(4, 0, 9, "0 Points")>
   Public Sub AttackCostsByTypeCountAndRange(ByVal AttackType As Integer, ByVal Attacks As Integer, ByVal Range As Integer, ByVal Expected As String)
     Using frm = NewInfantryUnit()
-      frm.tabAttacks.SelectedTab = frm.tabAttacks2
       Pick(frm.cboAttackType2, AttackType)
       Pick(frm.cboAttacks2, Attacks)
       Pick(frm.cboRange2, Range)
