@@ -16,7 +16,8 @@ Partial Public Class frmMain
 
   Private Sub cboCommandType_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboCommandType.SelectionChangeCommitted
     If cboCommandType.SelectedIndex <= 0 Then
-      EnableCommandControls(False)
+      ' The blank entry still belongs to a command unit, so the command controls stay enabled.
+      EnableCommandControls(True)
     Else
       EnableCommandControls(True)
     End If
@@ -175,6 +176,7 @@ Partial Public Class frmMain
   Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
     Dim frm As New frmAbout
     frm.ShowDialog()
+    frm.Dispose()
     frm = Nothing
   End Sub
 
