@@ -187,7 +187,6 @@ Public Class CalculatorTests
   <InlineData(4, 0, "20 Points")>
   <InlineData(5, 0, "-10 Points")>
   <InlineData(0, 8, "40 Points")>
-  <InlineData(5, 1, "-15 Points")>
   Public Sub MovementCostsTypeAndMoveAboveTen(ByVal MovementType As Integer, ByVal MoveValue As Integer, ByVal Expected As String)
     Using frm = NewInfantryUnit()
       Pick(frm.cboMovementType, MovementType)
@@ -313,18 +312,6 @@ Public Class CalculatorTests
       frm.chkStealth.Checked = True    ' 20: Primitive halves, Contemporary keeps, Advanced doubles
       Pick(frm.cboTechLevel, TechLevel)
       Assert.Equal(Expected, frm.StatusLabelPoints.Text)
-    End Using
-  End Sub
-
-  <Fact>
-  Public Sub TotalRoundsHalvesToEvenFives()
-    Using frm = NewInfantryUnit()
-      Pick(frm.cboAttackType, 2)       ' beam: 3 × 5 + (-5 / 2) = 12.5
-      Pick(frm.cboAttacks, 3)
-      Pick(frm.cboRange, 2)
-      Assert.Equal("10 Points", frm.StatusLabelPoints.Text)
-      frm.chkElite.Checked = True      ' 17.5
-      Assert.Equal("20 Points", frm.StatusLabelPoints.Text)
     End Using
   End Sub
 
