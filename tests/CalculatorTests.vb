@@ -49,7 +49,7 @@ Public Class CalculatorTests
   End Function
 
   '****************************************************
-  'JOBS
+  'USING THE PROGRAM
   '****************************************************
   <Fact>
   Public Sub StartOpensMainWindowWithEveryGroupDisabled()
